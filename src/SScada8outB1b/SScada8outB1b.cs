@@ -193,6 +193,46 @@ public partial class SScada8outB1b : Form
 		FileSystem.FileClose(1);
 	}
 
+	[MethodImpl(MethodImplOptions.NoInlining | MethodImplOptions.NoOptimization)]
+	private void LoadSettings()
+	{
+		ProjectData.ClearProjectError();
+		try
+		{
+			// The fields are read in the order MySaveSettings writes them: COM, BAUD, then the on
+			// string, off string and label of each output.
+			FileSystem.FileOpen(1, AppMemFile, OpenMode.Input);
+			FileSystem.Input(1, ref COM);
+			FileSystem.Input(1, ref BAUD);
+			TextBox[] array = new TextBox[24]
+			{
+				txtOutON1, txtOutOFF1, txtLabel1, txtOutON2, txtOutOFF2, txtLabel2, txtOutON3, txtOutOFF3, txtLabel3, txtOutON4,
+				txtOutOFF4, txtLabel4, txtOutON5, txtOutOFF5, txtLabel5, txtOutON6, txtOutOFF6, txtLabel6, txtOutON7, txtOutOFF7,
+				txtLabel7, txtOutON8, txtOutOFF8, txtLabel8
+			};
+			foreach (TextBox textBox in array)
+			{
+				string Value = textBox.Text;
+				FileSystem.Input(1, ref Value);
+				textBox.Text = Value;
+			}
+			FileSystem.FileClose(1);
+		}
+		catch (Exception obj)
+		{
+			// A missing file on the first run, or too few fields, ends here. The texts read before the
+			// failure keep their new values; the port and speed fall back to 1 and 9600.
+			ProjectData.SetProjectError(obj);
+			FileSystem.FileClose(1);
+			COM = "1";
+			BAUD = "9600";
+			ID = "1";
+			ProjectData.ClearProjectError();
+		}
+		txtCom.Text = COM;
+		txtBaud.Text = BAUD;
+	}
+
 	private void PortIspis()
 	{
 		LblMsg.Text = "Comm....";
