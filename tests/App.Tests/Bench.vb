@@ -1,17 +1,29 @@
 ''' <summary>
 ''' One test's working folder: a new temporary folder made the current directory, as a program's
-''' start folder is. Forms are shown as their start shows them, and all are closed on Dispose.
+''' start folder is, with stubs/device.py started there as the board on each port asked for. Forms
+''' are shown as their start shows them; all are closed, and the boards ended, on Dispose.
 ''' </summary>
 Public Class Bench
     Implements IDisposable
 
     Private ReadOnly Home As String = Environment.CurrentDirectory
     Private ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+    Private ReadOnly Boards As New List(Of Process)
     Private ReadOnly Forms As New List(Of Form)
 
     Public Sub New()
         IO.Directory.CreateDirectory(Folder)
         Environment.CurrentDirectory = Folder
+    End Sub
+
+    Public Sub Board(port As Integer, ParamArray values As String())
+        Dim root = AppDomain.CurrentDomain.BaseDirectory
+        Do Until IO.File.Exists(IO.Path.Combine(root, "stubs", "device.py"))
+            root = IO.Path.GetDirectoryName(root.TrimEnd("/"c))
+        Loop
+        Dim arguments = $"""{IO.Path.Combine(root, "stubs", "device.py")}"" {port} {String.Join(" ", values)}"
+        Boards.Add(Process.Start(New ProcessStartInfo("python3", arguments) With {.UseShellExecute = False}))
+        WaitFor(Function() IO.File.Exists("COM" & port))
     End Sub
 
     Public Function Show(type As Type) As Form
@@ -42,6 +54,10 @@ Public Class Bench
         For Each form In Forms
             form.Close()
             form.Dispose()
+        Next
+        For Each process In Boards
+            process.Kill()
+            process.WaitForExit()
         Next
         Environment.CurrentDirectory = Home
         IO.Directory.Delete(Folder, True)

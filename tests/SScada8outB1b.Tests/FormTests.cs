@@ -1,3 +1,4 @@
+using System.Diagnostics;
 using System.Drawing;
 using System.IO;
 using Xunit;
@@ -56,5 +57,43 @@ public class SettingsTests
 		form.btnSet.PerformClick();
 		form.cmdSaveAll.PerformClick();
 		Assert.Equal("A1", bench.Show().txtOutON1.Text);
+	}
+}
+
+public class SwitchTests
+{
+	[Fact]
+	public void TheBoardsReplyToTheConfiguredTextsSwitchesTheButtons()
+	{
+		using Bench bench = new Bench();
+		bench.Board(1);
+		SScada8outB1b form = bench.Show();
+		form.cmdOut1.PerformClick();
+		form.cmdOut2.PerformClick();
+		Assert.Equal(Color.LightGreen, form.cmdOut1.BackColor);
+		Assert.Equal(Color.LightGreen, form.cmdOut2.BackColor);
+		form.cmdOut1.PerformClick();
+		Assert.Equal(Color.Transparent, form.cmdOut1.BackColor);
+		Assert.Equal(Color.LightGreen, form.LblMsg.BackColor);
+	}
+
+	[Fact]
+	public void NoBoardNoReplyOrABadBaudShowTheError()
+	{
+		using Bench bench = new Bench();
+		SScada8outB1b form = bench.Show();
+		form.cmdOut1.PerformClick();
+		Assert.Equal("COM-BAUD-ID settings or Timeout Error!", form.LblMsg.Text);
+		bench.Board(1);
+		form.txtOutON2.Text = "1X2";
+		Stopwatch stopwatch = Stopwatch.StartNew();
+		form.cmdOut2.PerformClick();
+		Assert.InRange(stopwatch.ElapsedMilliseconds, 1900, 3000);
+		Assert.Equal("COM-BAUD-ID settings or Timeout Error!", form.LblMsg.Text);
+		Assert.Equal(Color.Transparent, form.cmdOut2.BackColor);
+		form.txtBaud.Text = "fast";
+		form.cmdOut1.PerformClick();
+		Assert.Equal(Color.LightPink, form.LblMsg.BackColor);
+		Assert.Equal(Color.Transparent, form.cmdOut1.BackColor);
 	}
 }
