@@ -94,6 +94,7 @@ L0:
 
         Exit Sub
 L1:
+        FileClose(1)
         COM = 1
         BAUD = 9600
         ID = "1"

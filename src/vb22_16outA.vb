@@ -117,6 +117,7 @@ L0:
         txtBaud.Text = BAUD
         Exit Sub
 L1:
+        FileClose(1)
         ' Assigning the integer to the String fields stores "1" and "9600", the same values as the
         ' designer's initial text.
         COM = 1

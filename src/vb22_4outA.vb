@@ -79,6 +79,7 @@ L0:
         txtBaud.Text = BAUD
         Exit Sub
 L1:
+        FileClose(1)
         COM = 1
         BAUD = 9600
         ID = "1"

@@ -91,6 +91,7 @@ L0:     'populate form with loaded settings
         Exit Sub
 
 L1:
+        FileClose(1)
         ' Any read error, such as a missing file, ends here; the numbers convert implicitly to the
         ' strings "1" and "9600".
         COM = 1

@@ -48,6 +48,24 @@ Public Class OpenTests
             Assert.False(Bench.Find(form, "GroupBox2").Enabled)
         End Using
     End Sub
+
+    <Theory>
+    <InlineData(GetType(vb22_4outA))>
+    <InlineData(GetType(vb22_16outA))>
+    <InlineData(GetType(vb22_8avA))>
+    <InlineData(GetType(vb22_16avA))>
+    Public Sub ASettingsFileWithTooFewFieldsFallsBackKeepsTheLabelReadAndCanBeSavedOver(type As Type)
+        Using bench As New Bench()
+            bench.Board(1)
+            IO.File.WriteAllText("AppMem", """2"",""4800"",""Pump""")
+            Dim form = bench.Show(type)
+            Assert.Equal("1", Bench.Find(form, "txtCom").Text)
+            Assert.Equal("9600", Bench.Find(form, "txtBaud").Text)
+            Assert.Equal("Pump", Bench.Find(form, "txtLabel1").Text)
+            Bench.Click(form, "cmdSaveAll")
+            Assert.Equal("COM1 ok", Bench.Find(form, "LblMsg").Text)
+        End Using
+    End Sub
 End Class
 
 Public Class OutputTests
