@@ -220,8 +220,8 @@ public partial class SScada8outB1b : Form
 		}
 		catch (Exception obj)
 		{
-			// A missing file on the first run, or too few fields, ends here. The texts read before the
-			// failure keep their new values; the port and speed fall back to 1 and 9600.
+			// A missing file on the first run, or too few fields, ends here. The texts read before
+			// the failure keep their new values; the port and speed fall back to 1 and 9600.
 			ProjectData.SetProjectError(obj);
 			FileSystem.FileClose(1);
 			COM = "1";
