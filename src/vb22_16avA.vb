@@ -103,9 +103,10 @@ L1:
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        ' Sends the poll every 2000 ms while the timer is enabled. Replies come back through
+        ' Sends the poll every 2000 ms while the timer is enabled and the port is open; a Save All
+        ' that could not reopen it leaves it closed. Replies come back through
         ' SerialPort1_DataReceived.
-        SerialPort1.Write("VAL" & vbCr)    'V01 to V16
+        If SerialPort1.IsOpen Then SerialPort1.Write("VAL" & vbCr)    'V01 to V16
     End Sub
 
     Private Sub cmdRead_Click(sender As Object, e As EventArgs) Handles cmdRead.Click
@@ -154,29 +155,34 @@ L1:
     End Sub
     'All serial incoming activity
     Dim RxStr1 As String
+    Dim RxBuffer As String = ""   'received text not yet ended by CR LF
     Dim UPort As String
     ''' <summary>
-    ''' This event runs off the UI thread. Invoke moves the label updates onto the UI thread, and
-    ''' any exception is dropped silently.
+    ''' This event runs off the UI thread. BeginInvoke moves the label updates onto the UI thread
+    ''' without waiting for them, so a Close there never waits on this handler, and any exception
+    ''' here is dropped silently. Each whole reply gathered in RxBuffer is handled on its own.
     ''' </summary>
     Private Sub SerialPort1_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
         Try
             Dim RxStr = SerialPort1.ReadExisting   'Read buffer
-            Invoke(Sub()
-                       RxStr1 = ""
-                       RxStr1 = RxStr   'sValue
-                       LblMsg.Text = RxStr1
-                       OnComFarbanje()
-                   End Sub)
+            BeginInvoke(Sub()
+                            RxBuffer &= RxStr
+                            Do While InStr(RxBuffer, vbCrLf) > 0
+                                RxStr1 = Strings.Left(RxBuffer, InStr(RxBuffer, vbCrLf) + 1)   'sValue
+                                RxBuffer = Mid(RxBuffer, Len(RxStr1) + 1)
+                                LblMsg.Text = RxStr1
+                                OnComFarbanje()
+                            Loop
+                        End Sub)
         Catch ex As Exception
 
         End Try
 
     End Sub
     ''' <summary>
-    ''' Handles one chunk as a single reading. For "V01=12.5" plus CrLf, Q1 = 10. Left keeps 8
-    ''' characters, giving "V01=12.5". Q5 = "V01=", and Right keeps 10 - 6 = 4 characters, giving
-    ''' "12.5". Chunks under six characters make Left or Right throw.
+    ''' Handles one whole reply as a single reading. For "V01=12.5" plus CrLf, Q1 = 10. Left keeps
+    ''' 8 characters, giving "V01=12.5". Q5 = "V01=", and Mid from the fifth character gives "12.5".
+    ''' A reply under six characters gives an empty value.
     ''' </summary>
     Private Sub OnComFarbanje()
         Dim Q1 As Integer = Len(RxStr1)
@@ -184,7 +190,7 @@ L1:
         LblMsg.Text = RxStr1
 
         Dim Q5 As String = Strings.Left(RxStr1, 4)
-        RxStr1 = Strings.Right(RxStr1, Q1 - 6)   'broj
+        RxStr1 = Strings.Mid(RxStr1, 5)   'broj
 
         ' Only the first four characters select the target label. A chunk that matches no prefix
         ' shows up only in LblMsg.

@@ -19,6 +19,7 @@ Public Class vb22_16outA
     Dim COM, BAUD, ID As String
     Dim AppMemFile As String
     Dim RxStr1 As String
+    Dim RxBuffer As String = ""   'received text not yet ended by CR LF
 
     Dim UPort As String
 
@@ -316,21 +317,25 @@ L1:
     End Sub
 
     ''' <summary>
-    ''' The event is raised on a worker thread, so the controls are only touched inside Invoke,
-    ''' which runs the lambda on the UI thread and waits for it to finish. Any exception, whether
-    ''' from Invoke while the form is closing or from OnComFarbanje, is discarded by the empty
-    ''' Catch.
+    ''' The event is raised on a worker thread, so the controls are only touched inside
+    ''' BeginInvoke, which runs the lambda on the UI thread and does not wait for it: a Close there
+    ''' never waits on this handler. The lambda gathers the text in RxBuffer and hands each whole
+    ''' reply, ended by CR LF, to OnComFarbanje. An exception from BeginInvoke while the form is
+    ''' closing is discarded by the empty Catch.
     ''' </summary>
     Private Sub SerialPort1_DataReceived(sender As Object, e As IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
         Try
             Dim RxString1 As String
             RxString1 = SerialPort1.ReadExisting() 'RxString je string, ima sve Enter i 00
-            Me.Invoke(Sub()
-                          RxStr1 = ""
-                          RxStr1 = RxString1
-                          LblMsg.Text = RxStr1
-                          OnComFarbanje()
-                      End Sub)
+            Me.BeginInvoke(Sub()
+                               RxBuffer &= RxString1
+                               Do While InStr(RxBuffer, vbCrLf) > 0
+                                   RxStr1 = Strings.Left(RxBuffer, InStr(RxBuffer, vbCrLf) + 1)
+                                   RxBuffer = Mid(RxBuffer, Len(RxStr1) + 1)
+                                   LblMsg.Text = RxStr1
+                                   OnComFarbanje()
+                               Loop
+                           End Sub)
 
         Catch ex As Exception
 
@@ -339,11 +344,9 @@ L1:
 
 
     ''' <summary>
-    ''' Drops the last two characters, which are expected to be the CR LF ending, then compares the
-    ''' rest with each reply string exactly. For example, "O3H" plus CR LF has length 5, Left keeps
-    ''' 3, and cmdOut3 turns LightGreen. A chunk holding text that matches nothing, part of a reply,
-    ''' or two replies together changes no colour. A one-character chunk gives Left a negative
-    ''' length, which throws and ends up in DataReceived's Catch.
+    ''' Drops the last two characters, the CR LF ending of one whole reply, then compares the rest
+    ''' with each reply string exactly. For example, "O3H" plus CR LF has length 5, Left keeps 3, and
+    ''' cmdOut3 turns LightGreen. A reply that matches nothing changes no colour.
     ''' </summary>
     Private Sub OnComFarbanje()
         Dim LenStr1 As Integer

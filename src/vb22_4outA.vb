@@ -20,6 +20,10 @@ Public Class vb22_4outA
     ''' matching.
     ''' </summary>
     Private RxStr1 As String
+    ''' <summary>
+    ''' Received text that is not yet a whole reply ended by CR LF.
+    ''' </summary>
+    Private RxBuffer As String = ""
     Dim UPort As String
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -150,14 +154,17 @@ L1:
         Try
             Dim rx As String
             rx = SerialPort1.ReadExisting()
-            ' Invoke runs the update on the UI thread; exceptions it rethrows are swallowed by the
-            ' empty Catch.
-            Invoke(Sub()
-                       RxStr1 = ""
-                       RxStr1 = rx
-                       LblMsg.Text = RxStr1
-                       OnComFarbanje()
-                   End Sub)
+            ' BeginInvoke runs the update on the UI thread without waiting for it, so a Close there
+            ' never waits on this handler. Each whole reply in RxBuffer is matched on its own.
+            BeginInvoke(Sub()
+                            RxBuffer &= rx
+                            Do While InStr(RxBuffer, vbCrLf) > 0
+                                RxStr1 = Strings.Left(RxBuffer, InStr(RxBuffer, vbCrLf) + 1)
+                                RxBuffer = Mid(RxBuffer, Len(RxStr1) + 1)
+                                LblMsg.Text = RxStr1
+                                OnComFarbanje()
+                            Loop
+                        End Sub)
         Catch ex As Exception
         End Try
     End Sub
@@ -166,9 +173,7 @@ L1:
         Dim Lenght As Integer
 
         Lenght = Len(RxStr1)
-        ' This assumes a CR LF terminator, so "O2H" & vbCrLf (5 characters) becomes "O2H". A chunk
-        ' shorter than two characters makes Left throw, and two replies in one chunk match
-        ' nothing.
+        ' Each reply comes whole with its CR LF, so "O2H" & vbCrLf (5 characters) becomes "O2H".
         RxStr1 = Strings.Left(RxStr1, Lenght - 2)
 
         If RxStr1 = "O1H" Then

@@ -18,9 +18,13 @@ Public Class vb22_8avA
     Private AppMemFile As String
     ''' <summary>
     ''' Shared between the DataReceived callback and OnComFarbanje, and only touched on the UI
-    ''' thread through Invoke.
+    ''' thread through BeginInvoke.
     ''' </summary>
     Private RxStr1 As String
+    ''' <summary>
+    ''' Received text that is not yet a whole reply ended by CR LF.
+    ''' </summary>
+    Private RxBuffer As String = ""
     Private UPort As String
 
     Private Delegate Sub RxUpdate()
@@ -105,7 +109,8 @@ L1:
 
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        SerialPort1.Write("VAL" & vbCr)
+        ' A Save All that could not reopen the port leaves it closed; polling goes on once it opens.
+        If SerialPort1.IsOpen Then SerialPort1.Write("VAL" & vbCr)
     End Sub
 
     Private Sub cmdRead_Click(sender As Object, e As EventArgs) Handles cmdRead.Click
@@ -158,14 +163,18 @@ L1:
 
             strx = SerialPort1.ReadExisting()
 
-            ' Any exception from the read or from the update, which Invoke passes back, is
-            ' swallowed, so the displays keep their last values.
-            Me.Invoke(New RxUpdate(Sub()
-                                       RxStr1 = ""
-                                       RxStr1 = strx 'store the content of the received buffer
-                                       LblMsg.Text = RxStr1 'make a copy for checking up
-                                       OnComFarbanje()
-                                   End Sub))
+            ' BeginInvoke does not wait for the update, so a Close on the UI thread never waits on
+            ' this handler; an exception from the read or from BeginInvoke is swallowed. Each whole
+            ' reply in RxBuffer is shown on its own.
+            Me.BeginInvoke(New RxUpdate(Sub()
+                                            RxBuffer &= strx 'store the content of the received buffer
+                                            Do While InStr(RxBuffer, vbCrLf) > 0
+                                                RxStr1 = Strings.Left(RxBuffer, InStr(RxBuffer, vbCrLf) + 1)
+                                                RxBuffer = Mid(RxBuffer, Len(RxStr1) + 1)
+                                                LblMsg.Text = RxStr1 'make a copy for checking up
+                                                OnComFarbanje()
+                                            Loop
+                                        End Sub))
 
 
         Catch ex As Exception
@@ -177,8 +186,8 @@ L1:
         Dim slen As Integer
         Dim akro As String
 
-        ' Example: "V03=12.5" plus CR LF gives slen 10, then "V03=12.5", prefix "V03=", and Right
-        ' with 10-6=4 gives "12.5"; replies under six characters make a negative length and throw.
+        ' Example: "V03=12.5" plus CR LF gives slen 10, then "V03=12.5", prefix "V03=", and Mid
+        ' from the fifth character gives "12.5"; a shorter reply gives an empty value.
         slen = Len(RxStr1)
 
         'remove 2 bytes from buffer
@@ -188,7 +197,7 @@ L1:
         LblMsg.Text = RxStr1
 
         akro = Microsoft.VisualBasic.Left(RxStr1, 4)
-        RxStr1 = Microsoft.VisualBasic.Right(RxStr1, slen - 6) 'value after the 4-character prefix
+        RxStr1 = Microsoft.VisualBasic.Mid(RxStr1, 5) 'value after the 4-character prefix
 
         ' An unknown prefix changes no display, though LblMsg still shows the raw reply.
         If akro = "V01=" Then lblV01.Text = RxStr1

@@ -70,11 +70,13 @@ End Class
 
 Public Class OutputTests
     <Theory>
-    <InlineData(GetType(vb22_4outA), "cmdOut3")>
-    <InlineData(GetType(vb22_16outA), "cmdOut12")>
-    Public Sub TheBoardsEchoSwitchesTheButtons(type As Type, other As String)
+    <InlineData(GetType(vb22_4outA), "cmdOut3", "")>
+    <InlineData(GetType(vb22_16outA), "cmdOut12", "")>
+    <InlineData(GetType(vb22_4outA), "cmdOut3", "--bytes")>
+    <InlineData(GetType(vb22_16outA), "cmdOut12", "--bytes")>
+    Public Sub TheBoardsEchoSwitchesTheButtons(type As Type, other As String, board As String)
         Using bench As New Bench()
-            bench.Board(1)
+            bench.Board(1, board)
             Dim form = bench.Show(type)
             Dim first = Bench.Find(form, "cmdOut1")
             Dim second = Bench.Find(form, other)
@@ -107,6 +109,41 @@ Public Class ReadingTests
             Assert.Equal("Start", Bench.Find(form, "cmdRead").Text)
             Bench.WaitFor(Function() False, 2.5)
             Assert.Equal(third, Bench.Find(form, "lblV03").Text)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData(GetType(vb22_8avA), "--bytes")>
+    <InlineData(GetType(vb22_16avA), "--bytes")>
+    <InlineData(GetType(vb22_8avA), "--all")>
+    <InlineData(GetType(vb22_16avA), "--all")>
+    Public Sub RepliesSplitIntoBytesOrSentTogetherEachReachTheirLabel(type As Type, board As String)
+        Using bench As New Bench()
+            bench.Board(1, board, "12.5", "7.25")
+            Dim form = bench.Show(type)
+            Bench.Click(form, "cmdRead")
+            Bench.WaitFor(Function() Bench.Find(form, "lblV02").Text = "7.25", 7)
+            Assert.Equal("12.5", Bench.Find(form, "lblV01").Text)
+            Assert.Equal("7.25", Bench.Find(form, "lblV02").Text)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData(GetType(vb22_8avA))>
+    <InlineData(GetType(vb22_16avA))>
+    Public Sub PollingWaitsOutASaveAllThatCannotOpenThePortAndGoesOnOnceItOpens(type As Type)
+        Using bench As New Bench()
+            bench.Board(1, "12.5")
+            Dim form = bench.Show(type)
+            Bench.Click(form, "cmdRead")
+            Bench.Find(form, "txtCom").Text = "3"
+            Bench.Click(form, "cmdSaveAll")
+            Bench.WaitFor(Function() False, 2.5)
+            Assert.StartsWith("Error opening port: ", Bench.Find(form, "LblMsg").Text)
+            Bench.Find(form, "txtCom").Text = "1"
+            Bench.Click(form, "cmdSaveAll")
+            Bench.WaitFor(Function() Bench.Find(form, "lblV01").Text = "12.5")
+            Assert.Equal("12.5", Bench.Find(form, "lblV01").Text)
         End Using
     End Sub
 End Class
