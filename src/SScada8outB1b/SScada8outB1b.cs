@@ -1,6 +1,5 @@
 using System;
 using System.Drawing;
-using System.IO.Ports;
 using System.Runtime.CompilerServices;
 using System.Windows.Forms;
 using Microsoft.VisualBasic;
@@ -173,7 +172,6 @@ public partial class SScada8outB1b : Form
 		LoadSettings();
 	}
 
-	[MethodImpl(MethodImplOptions.NoInlining | MethodImplOptions.NoOptimization)]
 	private void MySaveSettings()
 	{
 		COM = txtCom.Text;
@@ -193,10 +191,8 @@ public partial class SScada8outB1b : Form
 		FileSystem.FileClose(1);
 	}
 
-	[MethodImpl(MethodImplOptions.NoInlining | MethodImplOptions.NoOptimization)]
 	private void LoadSettings()
 	{
-		ProjectData.ClearProjectError();
 		try
 		{
 			// The fields are read in the order MySaveSettings writes them: COM, BAUD, then the on
@@ -204,30 +200,28 @@ public partial class SScada8outB1b : Form
 			FileSystem.FileOpen(1, AppMemFile, OpenMode.Input);
 			FileSystem.Input(1, ref COM);
 			FileSystem.Input(1, ref BAUD);
-			TextBox[] array = new TextBox[24]
+			TextBox[] boxes =
 			{
 				txtOutON1, txtOutOFF1, txtLabel1, txtOutON2, txtOutOFF2, txtLabel2, txtOutON3, txtOutOFF3, txtLabel3, txtOutON4,
 				txtOutOFF4, txtLabel4, txtOutON5, txtOutOFF5, txtLabel5, txtOutON6, txtOutOFF6, txtLabel6, txtOutON7, txtOutOFF7,
 				txtLabel7, txtOutON8, txtOutOFF8, txtLabel8
 			};
-			foreach (TextBox textBox in array)
+			foreach (TextBox textBox in boxes)
 			{
-				string Value = textBox.Text;
-				FileSystem.Input(1, ref Value);
-				textBox.Text = Value;
+				string value = textBox.Text;
+				FileSystem.Input(1, ref value);
+				textBox.Text = value;
 			}
 			FileSystem.FileClose(1);
 		}
-		catch (Exception obj)
+		catch (Exception)
 		{
 			// A missing file on the first run, or too few fields, ends here. The texts read before
 			// the failure keep their new values; the port and speed fall back to 1 and 9600.
-			ProjectData.SetProjectError(obj);
 			FileSystem.FileClose(1);
 			COM = "1";
 			BAUD = "9600";
 			ID = "1";
-			ProjectData.ClearProjectError();
 		}
 		txtCom.Text = COM;
 		txtBaud.Text = BAUD;
@@ -237,7 +231,6 @@ public partial class SScada8outB1b : Form
 	{
 		LblMsg.Text = "Comm....";
 		LblMsg.BackColor = Color.LightGreen;
-		ProjectData.ClearProjectError();
 		try
 		{
 			// Port and baud are read from the settings boxes on every send, so edits take effect
@@ -254,90 +247,86 @@ public partial class SScada8outB1b : Form
 			SerialPort1.ReadTimeout = 2000;
 			string text = SerialPort1.ReadLine();
 			LblMsg.Text = text;
-			int num = Strings.Len(text);
 			// The reply ends in a trailing character before the newline, so the last character is
-			// dropped before comparing. An empty reply makes num - 1 negative, Strings.Left
+			// dropped before comparing. An empty reply gives Strings.Left a negative length, it
 			// throws, and the catch shows the error message.
-			text = Strings.Left(text, checked(num - 1));
-			num = Strings.Len(text);
+			text = Strings.Left(text, Strings.Len(text) - 1);
 			// The reply is compared with every on and off string, so each button's colour follows
 			// whatever the device echoes. If two outputs share a command string, both buttons
 			// change colour.
-			if (Operators.CompareString(text, txtOutON1.Text, TextCompare: false) == 0)
+			if (text == txtOutON1.Text)
 			{
 				cmdOut1.BackColor = Color.LightGreen;
 			}
-			if (Operators.CompareString(text, txtOutOFF1.Text, TextCompare: false) == 0)
+			if (text == txtOutOFF1.Text)
 			{
 				cmdOut1.BackColor = Color.Transparent;
 			}
-			if (Operators.CompareString(text, txtOutON2.Text, TextCompare: false) == 0)
+			if (text == txtOutON2.Text)
 			{
 				cmdOut2.BackColor = Color.LightGreen;
 			}
-			if (Operators.CompareString(text, txtOutOFF2.Text, TextCompare: false) == 0)
+			if (text == txtOutOFF2.Text)
 			{
 				cmdOut2.BackColor = Color.Transparent;
 			}
-			if (Operators.CompareString(text, txtOutON3.Text, TextCompare: false) == 0)
+			if (text == txtOutON3.Text)
 			{
 				cmdOut3.BackColor = Color.LightGreen;
 			}
-			if (Operators.CompareString(text, txtOutOFF3.Text, TextCompare: false) == 0)
+			if (text == txtOutOFF3.Text)
 			{
 				cmdOut3.BackColor = Color.Transparent;
 			}
-			if (Operators.CompareString(text, txtOutON4.Text, TextCompare: false) == 0)
+			if (text == txtOutON4.Text)
 			{
 				cmdOut4.BackColor = Color.LightGreen;
 			}
-			if (Operators.CompareString(text, txtOutOFF4.Text, TextCompare: false) == 0)
+			if (text == txtOutOFF4.Text)
 			{
 				cmdOut4.BackColor = Color.Transparent;
 			}
-			if (Operators.CompareString(text, txtOutON5.Text, TextCompare: false) == 0)
+			if (text == txtOutON5.Text)
 			{
 				cmdOut5.BackColor = Color.LightGreen;
 			}
-			if (Operators.CompareString(text, txtOutOFF5.Text, TextCompare: false) == 0)
+			if (text == txtOutOFF5.Text)
 			{
 				cmdOut5.BackColor = Color.Transparent;
 			}
-			if (Operators.CompareString(text, txtOutON6.Text, TextCompare: false) == 0)
+			if (text == txtOutON6.Text)
 			{
 				cmdOut6.BackColor = Color.LightGreen;
 			}
-			if (Operators.CompareString(text, txtOutOFF6.Text, TextCompare: false) == 0)
+			if (text == txtOutOFF6.Text)
 			{
 				cmdOut6.BackColor = Color.Transparent;
 			}
-			if (Operators.CompareString(text, txtOutON7.Text, TextCompare: false) == 0)
+			if (text == txtOutON7.Text)
 			{
 				cmdOut7.BackColor = Color.LightGreen;
 			}
-			if (Operators.CompareString(text, txtOutOFF7.Text, TextCompare: false) == 0)
+			if (text == txtOutOFF7.Text)
 			{
 				cmdOut7.BackColor = Color.Transparent;
 			}
-			if (Operators.CompareString(text, txtOutON8.Text, TextCompare: false) == 0)
+			if (text == txtOutON8.Text)
 			{
 				cmdOut8.BackColor = Color.LightGreen;
 			}
-			if (Operators.CompareString(text, txtOutOFF8.Text, TextCompare: false) == 0)
+			if (text == txtOutOFF8.Text)
 			{
 				cmdOut8.BackColor = Color.Transparent;
 			}
 			SerialPort1.Close();
 		}
-		catch (Exception obj)
+		catch (Exception)
 		{
-			ProjectData.SetProjectError(obj);
 			LblMsg.BackColor = Color.LightPink;
 			LblMsg.Text = "COM-BAUD-ID settings or Timeout Error!";
 			// The port is closed here as well as on success, so a failed exchange does not leave
 			// it open for the next click.
 			SerialPort1.Close();
-			ProjectData.ClearProjectError();
 		}
 	}
 }
