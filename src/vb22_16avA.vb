@@ -180,39 +180,39 @@ L1:
 
     End Sub
     ''' <summary>
-    ''' Handles one whole reply as a single reading. For "V01=12.5" plus CrLf, Q1 = 10. Left keeps
-    ''' 8 characters, giving "V01=12.5". Q5 = "V01=", and Mid from the fifth character gives "12.5".
-    ''' A reply under six characters gives an empty value.
+    ''' Handles one whole reply as a single reading. For "V01=12.5" plus CrLf, slen = 10. Left
+    ''' keeps 8 characters, giving "V01=12.5". akro = "V01=", and Mid from the fifth character gives
+    ''' "12.5". A reply under six characters gives an empty value.
     ''' </summary>
     Private Sub OnComFarbanje()
-        Dim Q1 As Integer = Len(RxStr1)
-        RxStr1 = Strings.Left(RxStr1, Q1 - 2)    'ske
+        Dim slen As Integer = Len(RxStr1)
+        RxStr1 = Strings.Left(RxStr1, slen - 2)    'ske
         LblMsg.Text = RxStr1
 
-        Dim Q5 As String = Strings.Left(RxStr1, 4)
+        Dim akro As String = Strings.Left(RxStr1, 4)
         RxStr1 = Strings.Mid(RxStr1, 5)   'broj
 
         ' Only the first four characters select the target label. A chunk that matches no prefix
         ' shows up only in LblMsg.
-        If Q5 = "V01=" Then lblV01.Text = RxStr1
-        If Q5 = "V02=" Then lblV02.Text = RxStr1
-        If Q5 = "V03=" Then lblV03.Text = RxStr1
-        If Q5 = "V04=" Then lblV04.Text = RxStr1
+        If akro = "V01=" Then lblV01.Text = RxStr1
+        If akro = "V02=" Then lblV02.Text = RxStr1
+        If akro = "V03=" Then lblV03.Text = RxStr1
+        If akro = "V04=" Then lblV04.Text = RxStr1
 
-        If Q5 = "V05=" Then lblV05.Text = RxStr1
-        If Q5 = "V06=" Then lblV06.Text = RxStr1
-        If Q5 = "V07=" Then lblV07.Text = RxStr1
-        If Q5 = "V08=" Then lblV08.Text = RxStr1
+        If akro = "V05=" Then lblV05.Text = RxStr1
+        If akro = "V06=" Then lblV06.Text = RxStr1
+        If akro = "V07=" Then lblV07.Text = RxStr1
+        If akro = "V08=" Then lblV08.Text = RxStr1
 
-        If Q5 = "V09=" Then lblV09.Text = RxStr1
-        If Q5 = "V10=" Then lblV10.Text = RxStr1
-        If Q5 = "V11=" Then lblV11.Text = RxStr1
-        If Q5 = "V12=" Then lblV12.Text = RxStr1
+        If akro = "V09=" Then lblV09.Text = RxStr1
+        If akro = "V10=" Then lblV10.Text = RxStr1
+        If akro = "V11=" Then lblV11.Text = RxStr1
+        If akro = "V12=" Then lblV12.Text = RxStr1
 
-        If Q5 = "V13=" Then lblV13.Text = RxStr1
-        If Q5 = "V14=" Then lblV14.Text = RxStr1
-        If Q5 = "V15=" Then lblV15.Text = RxStr1
-        If Q5 = "V16=" Then lblV16.Text = RxStr1
+        If akro = "V13=" Then lblV13.Text = RxStr1
+        If akro = "V14=" Then lblV14.Text = RxStr1
+        If akro = "V15=" Then lblV15.Text = RxStr1
+        If akro = "V16=" Then lblV16.Text = RxStr1
     End Sub
 
 
